@@ -784,7 +784,7 @@ Public Class Logistics2
         Else
             ' This exits the whole application, not just this form, since screens here are hidden
             ' rather than closed.
-            Application.Exit() ' Terminate the application.
+            End ' Terminate the application.
         End If
     End Sub
 

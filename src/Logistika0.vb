@@ -27,7 +27,7 @@ Public Class Logistika0
         If result = MsgBoxResult.No Then
             e.Cancel = True
         Else
-            Application.Exit()
+            End
         End If
     End Sub
 

@@ -28,7 +28,7 @@ Public Class Logistika1
             e.Cancel = True
         Else 'ano zavirat program 
             ' Yes ends the whole application, not just this form.
-            Application.Exit()
+            End
         End If
 
     End Sub

@@ -84,7 +84,7 @@ Public Class ModelSelection
         If msg = MsgBoxResult.No Then
             e.Cancel = True
         Else
-            Application.Exit()
+            End
         End If
     End Sub
 

@@ -679,7 +679,7 @@ Public Class Production1
             e.Cancel = True         'Aborts the closing procedure
         Else
 
-            Application.Exit()      'Completes the exit process
+            End      'Completes the exit process
 
         End If
     End Sub

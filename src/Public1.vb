@@ -84,7 +84,7 @@ Public Class Public1
         Else
 
             'Close the form.
-            Application.Exit()
+            End
 
         End If
 

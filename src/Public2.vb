@@ -15,7 +15,7 @@ Public Class Public2
             e.Cancel = True
         Else
             ' Ends the whole application, so hidden forms do not keep it running.
-            Application.Exit()
+            End
         End If
     End Sub
 

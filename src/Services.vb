@@ -141,7 +141,7 @@ Public Class Services
         If result = MsgBoxResult.No Then
             e.Cancel = True
         Else
-            Application.Exit()
+            End
         End If
     End Sub
 

@@ -174,7 +174,7 @@ Public Class Logistics3
             e.Cancel = True
         Else
             ' Yes ends the whole application, not only this form.
-            Application.Exit()
+            End
 
         End If
 
