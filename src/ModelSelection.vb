@@ -55,6 +55,12 @@ Public Class ModelSelection
         Logistics2.Show()
     End Sub
 
+    Private Sub Lbl_Logistics_Click(sender As Object, e As EventArgs) Handles Lbl_Logistics.Click
+        Me.Hide()
+        Logistika0.Logistika0_Load1()
+        Logistika0.Show()
+    End Sub
+
     Private Sub Lnk_Production_Click(sender As Object, e As EventArgs) Handles Lnk_Production.Click
         Me.Hide()
         Production1.Production1_Load1()

@@ -40,10 +40,13 @@ Public Module UI
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>Shows Intro and presses its language button (1 Czech, 2 Polish, 3 Slovak, 4 English).</summary>
+    ''' <summary>
+    ''' Starts the program afresh (every screen made anew), shows Intro and presses its language
+    ''' button (1 Czech, 2 Polish, 3 Slovak, 4 English).
+    ''' </summary>
     Public Sub Start(ByVal language As Integer)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Hide()
+        For Each screen In GetType(MyProject.MyForms).GetProperties().Where(Function(p) GetType(Form).IsAssignableFrom(p.PropertyType))
+            screen.SetValue(MyProject.Forms, Nothing)
         Next
         MyProject.Forms.Intro.Show()
         Dim buttons() As Control = {MyProject.Forms.Intro.Btn_Czech, MyProject.Forms.Intro.Btn_Polish,
@@ -59,6 +62,11 @@ Public Module UI
         bar.Value = value
         Raise(bar, "OnScroll", EventArgs.Empty)
     End Sub
+
+    ''' <summary>The placeholder pictures are flat colours, each its own: one pixel tells them apart.</summary>
+    Public Function Shows(ByVal picture As Image, ByVal expected As Image) As Boolean
+        Return picture IsNot Nothing AndAlso CType(picture, Bitmap).GetPixel(0, 0) = CType(expected, Bitmap).GetPixel(0, 0)
+    End Function
 
     Private Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
         control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {e})
