@@ -67,14 +67,14 @@ Public Class Logistics2
     ''' <summary>
     ''' Day series indexed 0 to 60, filled by OutputData and read by the animation.
     ''' </summary>
-    Private MaterialInventoryA(60) As Single
-    Private MaterialInventoryB(60) As Single
-    Private MaterialInventoryC(60) As Single
-    Private MaterialInventoryD(60) As Single
-    Private Profit(60) As Double
-    Private ProductionVA(60) As Single
-    Private ProductionVB(60) As Single
-    Private ProductionVC(60) As Single
+    Private MaterialInventoryA(61) As Single
+    Private MaterialInventoryB(61) As Single
+    Private MaterialInventoryC(61) As Single
+    Private MaterialInventoryD(61) As Single
+    Private Profit(61) As Double
+    Private ProductionVA(61) As Single
+    Private ProductionVB(61) As Single
+    Private ProductionVC(61) As Single
 
     Private QuantityA As Single
     Private QuantityB As Single
@@ -393,7 +393,7 @@ Public Class Logistics2
     Sub OutputData()
         Dim Ret As Int16
         Dim i As Long
-        Const ROWS As Integer = 60
+        Const ROWS As Integer = 61
 
         Dim Col1(ROWS) As Single ' results of simulation
         Dim Col2(ROWS) As Single ' times of simulation
@@ -402,8 +402,8 @@ Public Class Logistics2
 
         VarName = "MaterialInventory[A]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        ' Ret is used as the last index copied, so Ret + 1 values are taken. The target arrays end
-        ' at index 60, one past ROWS.
+        ' Ret is used as the last index copied, so Ret + 1 values are taken: the 61 days 0 to 60,
+        ' and one empty slot at index 61.
         For i = 0 To Ret
             Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             MaterialInventoryA(i) = Col1(i).ToString
@@ -438,8 +438,7 @@ Public Class Logistics2
         Next i
 
         ' Col1 is reused for every variable, so this read must stay directly after the CASHFLOW
-        ' fetch. Index 59 is the last of the ROWS = 60 values requested and is kept as the
-        ' end-of-run total.
+        ' fetch. Index 59, the day before the run's last, is kept as the end-of-run total.
         If SimulationPassing = 1 Then CumulativeProfit = CSng(Col1(59).ToString)
         If FeedbackSimulationPassing = 1 Then FCumulativeProfit = CSng(Col1(59).ToString)
         If OptimizationPassing = 1 Then OCumulativeProfit = CSng(Col1(59).ToString)

@@ -56,7 +56,9 @@ Public Class LogisticsTests
                    Assert.True(sim.Btn_Optimize.Enabled)
                    Assert.True(sim.Check_Feedback.Enabled)
                    Assert.True(sim.Lbl_Material.Visible)
-                   Assert.True(IsNumeric(sim.Lbl_MaterialA.Text) AndAlso IsNumeric(sim.Lbl_ProductVC.Text))
+                   Dim materials = {sim.Lbl_MaterialA, sim.Lbl_MaterialB, sim.Lbl_MaterialC, sim.Lbl_MaterialD}
+                   Assert.True(materials.Sum(Function(l) CDbl(l.Text)) > 0, "the last day shows stock")
+                   Assert.Equal(CDbl(sim.Lbl_MaterialA.Text) > 0, UI.Shows(sim.Pix_A1.BackgroundImage, RalbeVik.My.Resources.Resources.BoxA))
                    Assert.Equal(20, Logistics2.MinimalInventoryA)
                    Assert.Equal(100, Logistics2.MaximalInventoryD)
                    Assert.True(Logistics2.TotalExpeditionVA > 0)
