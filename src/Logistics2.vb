@@ -438,10 +438,11 @@ Public Class Logistics2
         Next i
 
         ' Col1 is reused for every variable, so this read must stay directly after the CASHFLOW
-        ' fetch. Index 59, the day before the run's last, is kept as the end-of-run total.
-        If SimulationPassing = 1 Then CumulativeProfit = CSng(Col1(59).ToString)
-        If FeedbackSimulationPassing = 1 Then FCumulativeProfit = CSng(Col1(59).ToString)
-        If OptimizationPassing = 1 Then OCumulativeProfit = CSng(Col1(59).ToString)
+        ' fetch. Index 60, the run's last day and the last of the ROWS = 61 values requested, is
+        ' kept as the end-of-run total.
+        If SimulationPassing = 1 Then CumulativeProfit = CSng(Col1(60).ToString)
+        If FeedbackSimulationPassing = 1 Then FCumulativeProfit = CSng(Col1(60).ToString)
+        If OptimizationPassing = 1 Then OCumulativeProfit = CSng(Col1(60).ToString)
 
         VarName = "Production[VA]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
@@ -551,47 +552,47 @@ Public Class Logistics2
         For i = 0 To Ret
             Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
         Next i
-        ' Like CASHFLOW, the totals come from row 59 and must be read before the next fetch
+        ' Like CASHFLOW, the totals come from row 60 and must be read before the next fetch
         ' overwrites Col1.
-        If SimulationPassing = 1 Then TotalExpeditionVA = CSng(Col1(59).ToString)
-        If FeedbackSimulationPassing = 1 Then FTotalExpeditionVA = CSng(Col1(59).ToString)
-        If OptimizationPassing = 1 Then OTotalExpeditionVA = CSng(Col1(59).ToString)
+        If SimulationPassing = 1 Then TotalExpeditionVA = CSng(Col1(60).ToString)
+        If FeedbackSimulationPassing = 1 Then FTotalExpeditionVA = CSng(Col1(60).ToString)
+        If OptimizationPassing = 1 Then OTotalExpeditionVA = CSng(Col1(60).ToString)
 
         VarName = "TEVB"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
             Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
         Next i
-        If SimulationPassing = 1 Then TotalExpeditionVB = CSng(Col1(59).ToString)
-        If FeedbackSimulationPassing = 1 Then FTotalExpeditionVB = CSng(Col1(59).ToString)
-        If OptimizationPassing = 1 Then OTotalExpeditionVB = CSng(Col1(59).ToString)
+        If SimulationPassing = 1 Then TotalExpeditionVB = CSng(Col1(60).ToString)
+        If FeedbackSimulationPassing = 1 Then FTotalExpeditionVB = CSng(Col1(60).ToString)
+        If OptimizationPassing = 1 Then OTotalExpeditionVB = CSng(Col1(60).ToString)
 
         VarName = "TEVC"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
             Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
         Next i
-        If SimulationPassing = 1 Then TotalExpeditionVC = CSng(Col1(59).ToString)
-        If FeedbackSimulationPassing = 1 Then FTotalExpeditionVC = CSng(Col1(59).ToString)
-        If OptimizationPassing = 1 Then OTotalExpeditionVC = CSng(Col1(59).ToString)
+        If SimulationPassing = 1 Then TotalExpeditionVC = CSng(Col1(60).ToString)
+        If FeedbackSimulationPassing = 1 Then FTotalExpeditionVC = CSng(Col1(60).ToString)
+        If OptimizationPassing = 1 Then OTotalExpeditionVC = CSng(Col1(60).ToString)
 
         VarName = "InventoryTurnover"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
             Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
         Next i
-        If SimulationPassing = 1 Then InventoryTurnover = CSng(Col1(59).ToString)
-        If FeedbackSimulationPassing = 1 Then FInventoryTurnover = CSng(Col1(59).ToString)
-        If OptimizationPassing = 1 Then OInventoryTurnover = CSng(Col1(59).ToString)
+        If SimulationPassing = 1 Then InventoryTurnover = CSng(Col1(60).ToString)
+        If FeedbackSimulationPassing = 1 Then FInventoryTurnover = CSng(Col1(60).ToString)
+        If OptimizationPassing = 1 Then OInventoryTurnover = CSng(Col1(60).ToString)
 
         VarName = "InventoryTurnoverRatio"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
             Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
         Next i
-        If SimulationPassing = 1 Then InventoryTurnoverRatio = CSng(Col1(59).ToString)
-        If FeedbackSimulationPassing = 1 Then FInventoryTurnoverRatio = CSng(Col1(59).ToString)
-        If OptimizationPassing = 1 Then OInventoryTurnoverRatio = CSng(Col1(59).ToString)
+        If SimulationPassing = 1 Then InventoryTurnoverRatio = CSng(Col1(60).ToString)
+        If FeedbackSimulationPassing = 1 Then FInventoryTurnoverRatio = CSng(Col1(60).ToString)
+        If OptimizationPassing = 1 Then OInventoryTurnoverRatio = CSng(Col1(60).ToString)
 
         ' Inputs stay off while the loop below runs on the UI thread, so no second run can start
         ' mid-animation. They come back only when both custom graphs are drawn, and stay off if

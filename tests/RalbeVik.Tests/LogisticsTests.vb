@@ -79,6 +79,10 @@ Public Class LogisticsTests
                    Dim table = MyProject.Forms.Logistics3
                    Assert.True(table.Visible)
                    Assert.Equal(String.Format("{0:$#,##0}", Int(Logistics2.CumulativeProfit)), table.KZB.Text)
+                   Dim cash(61) As Single, days(61) As Single
+                   VensimDLLWrapper.vensim_get_data("Base.vdf", "CASHFLOW", "time", cash, days, 61)
+                   Assert.Equal(60.0F, days(60))
+                   Assert.Equal(String.Format("{0:$#,##0}", Int(cash(60))), table.KZB.Text)
                    Assert.Equal(String.Format("{0:$#,##0}", Int(Logistics2.FCumulativeProfit)), table.KZF.Text)
                    Assert.Equal(String.Format("{0:$#,##0}", Int(Logistics2.OCumulativeProfit)), table.KZO.Text)
                    Assert.Equal(CStr(Int(Logistics2.OMinimalInventoryA)), table.AOmin.Text)
