@@ -32,12 +32,13 @@ Public Class Logistika0
     End Sub
 
     ''' <summary>
-    ''' Restores the starting state: the white boxes cover the diagram and the part labels are
-    ''' hidden. It does not reset clicked.
+    ''' Restores the starting state: the white boxes cover the diagram, the part labels are
+    ''' hidden and clicked is back at 0.
     ''' </summary>
     Sub Logistika0_Load1()
 
         PreVentFlicker()
+        clicked = 0
 
         '' Vychozi hodnoty pro udalost Udalost1 ''
         Lbl_Alpha.Visible = False

@@ -23,6 +23,12 @@ Public Class LogisticsTests
                    UI.Click(story.Btn_Story)
                    Assert.False(story.Visible)
                    Assert.True(MyProject.Forms.Logistika1.Visible)
+                   UI.Click(MyProject.Forms.Logistika1.Btn_Sim)
+                   UI.Click(MyProject.Forms.Logistics2.Btn_Exit)
+                   UI.Click(MyProject.Forms.ModelSelection.Lbl_Logistics)
+                   Assert.True(story.hideproduct.Visible)
+                   UI.Click(story.Btn_Story)
+                   Assert.False(story.hideproduct.Visible)
                End Sub)
     End Sub
 
