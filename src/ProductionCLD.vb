@@ -5,8 +5,13 @@ Public Class ProductionCLD
     ''' <summary>
     ''' Shows the causal loop diagram of the figure clicked on Production1: 1 revenue, 2 profit,
     ''' 3 expenses, 4 orders; in English for language 4, in Slovak for 3, else the plain one.
+    ''' The back button reads as Production1's does in the chosen language.
     ''' </summary>
     Public Sub ProductionCLD_Load1()
+        If Intro.Language = 1 Then Btn_Back.Text = "Zpět"
+        If Intro.Language = 2 Then Btn_Back.Text = "Powrót"
+        If Intro.Language = 3 Then Btn_Back.Text = "Späť"
+        If Intro.Language = 4 Then Btn_Back.Text = "Back"
         Select Case Production1.Task_Nr
             Case 1
                 Me.BackgroundImage = Pick(My.Resources.CLDCF, My.Resources.CLDCFEN, My.Resources.CLDCFSK)

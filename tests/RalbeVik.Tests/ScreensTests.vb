@@ -62,6 +62,7 @@ Public Class ProductionTests
                    UI.Click(MyProject.Forms.ModelSelection.Lnk_Production)
                    UI.Click(MyProject.Forms.Production1.Real_Profit)
                    Assert.True(UI.Shows(MyProject.Forms.ProductionCLD.BackgroundImage, Pictures.CLD))
+                   Assert.Equal("Zpět", MyProject.Forms.ProductionCLD.Btn_Back.Text)
                End Sub)
     End Sub
 End Class
