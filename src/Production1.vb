@@ -569,10 +569,10 @@ Public Class Production1
             Lbl_productC.Text = String.Format("{0:#,##0}", Int(ProductsC(ActualTime)))
             Change_revenue.Text = String.Format("{0:#,##0}%", Int(PctDifferenceRevenue(ActualTime)))
             ShowTheatre()
-
+            Application.DoEvents()
         Next
-        ' The loop neither waits nor yields between frames, so when it ends the controls hold the
-        ' values for index 59.
+        ' Each frame is drawn before the next, with no wait between them, so when the loop ends
+        ' the controls hold the values for index 59.
         EnableEverything()
 
     End Sub
