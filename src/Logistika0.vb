@@ -65,10 +65,12 @@ Public Class Logistika0
 
         Lbl_text.Text = "Firma vyrábí výrobky ALFA, BETA a GAMA, na základě závazných objednávek svých klientů. Doba výroby činí 3 dny."
 
+        Application.DoEvents()
         System.Threading.Thread.Sleep(500)
         ''Milisekundy 500 = 0,5 sekundy''
         hideproduct.Visible = False
 
+        Application.DoEvents()
         System.Threading.Thread.Sleep(500)
         ''Milisekundy 500 = 0,5 sekundy''
         Lbl_Alpha.Visible = True
@@ -88,10 +90,12 @@ Public Class Logistika0
         Lbl_text.AppendText("1. maximální výše zásob je 100 kusů za každý polotovar a na tuto výši se doplňuje vždy při poklesu zásoby na 20 kusů (udržovat minimum)" & Environment.NewLine)
         Lbl_text.AppendText("2. jednou měsíčně se doplní zásoby ve skladu podle průměrné spotřeby za předcházející období (periodické). Firma ale nemá cizí zdroje, proto může nakoupit pouze do výše zůstatku svých finančních zdrojů." & Environment.NewLine)
 
+        Application.DoEvents()
         System.Threading.Thread.Sleep(500)
         ''Milisekundy 500 = 0,5 sekundy''
 
         hidematerial.Visible = False
+        Application.DoEvents()
         System.Threading.Thread.Sleep(500)
         ''Milisekundy 500 = 0,5 sekundy''
 
@@ -107,6 +111,7 @@ Public Class Logistika0
 
         Lbl_text.Text = "Výrobky jsou z polotovarů vyráběny podle pevného předpisu, neexistuje výrobní odpad."
 
+        Application.DoEvents()
         System.Threading.Thread.Sleep(500)
         ''Milisekundy 500 = 0,5 sekundy''
 

@@ -14,8 +14,11 @@ Public Class LogisticsTests
                    Dim story = MyProject.Forms.Logistika0
                    Assert.True(story.Visible)
                    Assert.True(story.hideproduct.Visible)
+                   Dim textShownUnderTheCover = False
+                   story.BeginInvoke(Sub() textShownUnderTheCover = story.hideproduct.Visible AndAlso story.Lbl_text.Text <> "")
                    UI.Click(story.Btn_Story)
                    Assert.False(story.hideproduct.Visible)
+                   Assert.True(textShownUnderTheCover, "the window is drawn between the steps")
                    UI.Click(story.Btn_Story)
                    Assert.False(story.hidematerial.Visible)
                    UI.Click(story.Btn_Story)
