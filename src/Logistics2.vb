@@ -603,6 +603,7 @@ Public Class Logistics2
         For j = 0 To 20
             If Optimize = 1 Then
                 If Intro.Language = 1 Then Lbl_day.Text = "Optimalizuji"
+                If Intro.Language = 2 Then Lbl_day.Text = "Optymalizuję"
                 If Intro.Language = 3 Then Lbl_day.Text = "Optimalizujem"
                 If Intro.Language = 4 Then Lbl_day.Text = "Optimizing"
                 Label6.Visible = False
@@ -789,6 +790,8 @@ Public Class Logistics2
     End Sub
 
     Private Sub BTN_Simulate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Simulate.Click
+        ' Feedback is read from the box again, so an unchecked box gives the base run.
+        GetValues()
         Optimize = 0
         Label3.Visible = False
         Label7.Visible = False
@@ -815,8 +818,9 @@ Public Class Logistics2
 
         If Check_Feedback.Checked = True Then
             Pix_Feedback.Visible = False
-            ' Feedback is set here but not cleared when the box is unchecked. It returns to 0 only
-            ' when GetValues runs from a slider or radio change.
+            ' Feedback is set here but not cleared when the box is unchecked, so the comparison
+            ' table keeps the feedback run after Optimize unchecks the box. It returns to 0 when
+            ' GetValues runs from Simulate or a slider or radio change.
             Feedback = 1
             Simulate()
         Else
@@ -846,14 +850,14 @@ Public Class Logistics2
     End Sub
 
     Private Sub Btn_Optimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Optimize.Click
-        Optimize = 1
         Label3.Visible = False
         Label7.Visible = False
         Label8.Visible = False
 
         ' Setting Checked here raises Check_Feedback_CheckedChanged. Its unchecked branch starts
-        ' no run.
+        ' no run but sets Optimize to 0, so Optimize is set after it.
         If Check_Feedback.Checked = True Then Check_Feedback.Checked = False
+        Optimize = 1
         OptimizationPassing = 1
         Label6.Visible = False
         Optimization()

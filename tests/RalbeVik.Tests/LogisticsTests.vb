@@ -79,6 +79,11 @@ Public Class LogisticsTests
         UI.Run(Sub()
                    Dim sim = Simulator()
                    UI.Click(sim.BTN_Simulate)
+                   Dim baseProfit = Logistics2.CumulativeProfit
+                   sim.Check_Feedback.Checked = True
+                   sim.Check_Feedback.Checked = False
+                   UI.Click(sim.BTN_Simulate)
+                   Assert.Equal(baseProfit, Logistics2.CumulativeProfit)
                    sim.Check_Feedback.Checked = True
                    UI.Click(sim.Btn_Optimize)
                    Assert.True(sim.Btn_next.Enabled)
