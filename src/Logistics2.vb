@@ -398,42 +398,36 @@ Public Class Logistics2
         Dim Col1(ROWS) As Single ' results of simulation
         Dim Col2(ROWS) As Single ' times of simulation
         Dim VarName As String ' name of Vensim variable
-        Dim Abort As String
 
         VarName = "MaterialInventory[A]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         ' Ret is used as the last index copied, so Ret + 1 values are taken: the 61 days 0 to 60,
         ' and one empty slot at index 61.
         For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             MaterialInventoryA(i) = Col1(i).ToString
         Next i
 
         VarName = "MaterialInventory[B]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             MaterialInventoryB(i) = Col1(i).ToString
         Next i
 
         VarName = "MaterialInventory[C]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             MaterialInventoryC(i) = Col1(i).ToString
         Next i
 
         VarName = "MaterialInventory[D]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             MaterialInventoryD(i) = Col1(i).ToString
         Next i
 
         VarName = "CASHFLOW"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             Profit(i) = Col1(i).ToString
         Next i
 
@@ -447,29 +441,23 @@ Public Class Logistics2
         VarName = "Production[VA]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             ProductionVA(i) = Col1(i).ToString
         Next i
 
         VarName = "Production[VB]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             ProductionVB(i) = Col1(i).ToString
         Next i
 
         VarName = "Production[VC]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
         For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
             ProductionVC(i) = Col1(i).ToString
         Next i
 
         VarName = "MinimalInventory[A]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
 
         ' Minimum and maximum levels are read from the first row only, so they are taken as the
         ' values at the start of the run.
@@ -479,9 +467,6 @@ Public Class Logistics2
 
         VarName = "MinimalInventory[B]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
 
         If SimulationPassing = 1 Then MinimalInventoryB = CSng(Col1(0).ToString)
         If FeedbackSimulationPassing = 1 Then FMinimalInventoryB = CSng(Col1(0).ToString)
@@ -489,9 +474,6 @@ Public Class Logistics2
 
         VarName = "MinimalInventory[C]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
 
         If SimulationPassing = 1 Then MinimalInventoryC = CSng(Col1(0).ToString)
         If FeedbackSimulationPassing = 1 Then FMinimalInventoryC = CSng(Col1(0).ToString)
@@ -499,9 +481,6 @@ Public Class Logistics2
 
         VarName = "MinimalInventory[D]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
 
         If SimulationPassing = 1 Then MinimalInventoryD = CSng(Col1(0).ToString)
         If FeedbackSimulationPassing = 1 Then FMinimalInventoryD = CSng(Col1(0).ToString)
@@ -509,9 +488,6 @@ Public Class Logistics2
 
         VarName = "MaximalInventory[A]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
 
         If SimulationPassing = 1 Then MaximalInventoryA = CSng(Col1(0).ToString)
         If FeedbackSimulationPassing = 1 Then FMaximalInventoryA = CSng(Col1(0).ToString)
@@ -519,9 +495,6 @@ Public Class Logistics2
 
         VarName = "MaximalInventory[B]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
 
         If SimulationPassing = 1 Then MaximalInventoryB = CSng(Col1(0).ToString)
         If FeedbackSimulationPassing = 1 Then FMaximalInventoryB = CSng(Col1(0).ToString)
@@ -529,9 +502,6 @@ Public Class Logistics2
 
         VarName = "MaximalInventory[C]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
 
         If SimulationPassing = 1 Then MaximalInventoryC = CSng(Col1(0).ToString)
         If FeedbackSimulationPassing = 1 Then FMaximalInventoryC = CSng(Col1(0).ToString)
@@ -539,9 +509,6 @@ Public Class Logistics2
 
         VarName = "MaximalInventory[D]"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
 
         If SimulationPassing = 1 Then MaximalInventoryD = CSng(Col1(0).ToString)
         If FeedbackSimulationPassing = 1 Then FMaximalInventoryD = CSng(Col1(0).ToString)
@@ -549,9 +516,6 @@ Public Class Logistics2
 
         VarName = "TEVA"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
         ' Like CASHFLOW, the totals come from row 60 and must be read before the next fetch
         ' overwrites Col1.
         If SimulationPassing = 1 Then TotalExpeditionVA = CSng(Col1(60).ToString)
@@ -560,36 +524,24 @@ Public Class Logistics2
 
         VarName = "TEVB"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
         If SimulationPassing = 1 Then TotalExpeditionVB = CSng(Col1(60).ToString)
         If FeedbackSimulationPassing = 1 Then FTotalExpeditionVB = CSng(Col1(60).ToString)
         If OptimizationPassing = 1 Then OTotalExpeditionVB = CSng(Col1(60).ToString)
 
         VarName = "TEVC"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
         If SimulationPassing = 1 Then TotalExpeditionVC = CSng(Col1(60).ToString)
         If FeedbackSimulationPassing = 1 Then FTotalExpeditionVC = CSng(Col1(60).ToString)
         If OptimizationPassing = 1 Then OTotalExpeditionVC = CSng(Col1(60).ToString)
 
         VarName = "InventoryTurnover"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
         If SimulationPassing = 1 Then InventoryTurnover = CSng(Col1(60).ToString)
         If FeedbackSimulationPassing = 1 Then FInventoryTurnover = CSng(Col1(60).ToString)
         If OptimizationPassing = 1 Then OInventoryTurnover = CSng(Col1(60).ToString)
 
         VarName = "InventoryTurnoverRatio"
         Ret = VensimDLLWrapper.vensim_get_data(RunName, VarName, "time", Col1, Col2, ROWS)
-        For i = 0 To Ret
-            Abort = "Time = " & Col2(i) & ", Value = " & Col1(i)
-        Next i
         If SimulationPassing = 1 Then InventoryTurnoverRatio = CSng(Col1(60).ToString)
         If FeedbackSimulationPassing = 1 Then FInventoryTurnoverRatio = CSng(Col1(60).ToString)
         If OptimizationPassing = 1 Then OInventoryTurnoverRatio = CSng(Col1(60).ToString)

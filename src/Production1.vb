@@ -413,77 +413,66 @@ Public Class Production1
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
 
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             PctOrdersChange(l) = yval(l).ToString
         Next l
 
         strOut = "PctDifferenceProfit"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             PctDifferenceProfit(l) = yval(l).ToString
         Next l
 
         strOut = "PctDifferenceExpenses"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             PctDifferenceExpenses(l) = yval(l).ToString
         Next l
 
         strOut = "PctDifferenceRevenue"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             PctDifferenceRevenue(l) = yval(l).ToString
         Next l
 
         strOut = "CUMPossibleRevenue"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             PossibleRevenue(l) = yval(l).ToString
         Next l
 
         strOut = "CUMRevenue"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             Revenue(l) = yval(l).ToString
         Next l
 
         strOut = "NetPossibleProfit"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             NetPossibleProfit(l) = yval(l).ToString
         Next l
 
         strOut = "NetProfit"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             NetProfit(l) = yval(l).ToString
         Next l
 
         strOut = "CUMPossibleExpenses"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             CUMPossibleExpenses(l) = yval(l).ToString
         Next l
 
         strOut = "CUMExpenses"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             CUMExpenses(l) = yval(l).ToString
         Next l
 
         strOut = "SUMPossibleDemand"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             ' The text is converted back to Integer here, so a demand of 12.5 or 13.5 is stored as
             ' a whole number by VB rounding.
             SUMPossibleDemand(l) = yval(l).ToString
@@ -492,49 +481,42 @@ Public Class Production1
         strOut = "SUMRealDemand"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             SUMRealDemand(l) = yval(l).ToString
         Next l
 
         strOut = "SUMMaterial"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             SUMMaterial(l) = yval(l).ToString
         Next l
 
         strOut = "SUMMoulding"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             SUMMoulding(l) = yval(l).ToString
         Next l
 
         strOut = "SUMPackaging"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             SumPackaging(l) = yval(l).ToString
         Next l
 
         strOut = "CUMProduction[VA]"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             ProductsA(l) = yval(l).ToString
         Next l
 
         strOut = "CUMProduction[VB]"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             ProductsB(l) = yval(l).ToString
         Next l
 
         strOut = "CUMProduction[VC]"
         err = VensimDLLWrapper.vensim_get_data(Runname, strOut, "time", yval, xval, 60)
         For l = 0 To err
-            strOut = "Time = " & xval(l) & ", Value = " & yval(l)
             ProductsC(l) = yval(l).ToString
         Next l
 

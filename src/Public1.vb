@@ -292,8 +292,6 @@ Public Class Public1
         ' The loop runs to ErrorNumber inclusive, so it copies one slot more than the count
         ' returned; Value has 21 slots (0 to 20), so index 20 stays in range.
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             People(I) = Value(I).ToString
         Next
 
@@ -304,8 +302,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Money(I) = Value(I).ToString
         Next
 
@@ -313,8 +309,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Safety(I) = Value(I).ToString
         Next
 
@@ -322,8 +316,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Air(I) = Value(I).ToString
         Next
 
@@ -331,8 +323,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Culture(I) = Value(I).ToString
         Next
 
@@ -340,8 +330,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Sports(I) = Value(I).ToString
         Next
 
@@ -349,8 +337,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Unemployment(I) = Value(I).ToString
         Next
 
@@ -358,8 +344,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Kinder(I) = Value(I).ToString
         Next
 
@@ -367,8 +351,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Housing(I) = Value(I).ToString
         Next
 
@@ -376,8 +358,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Green(I) = Value(I).ToString
         Next
 
@@ -385,8 +365,6 @@ Public Class Public1
         seriesName = "time"
         ErrorNumber = vensim_get_data(Runname, varName, seriesName, Value, TimeValue, 20)
         For I = 0 To ErrorNumber
-            Dim trace1 As String
-            trace1 = "Time = " & TimeValue(I) & ", Value = " & Value(I)
             Parking(I) = Value(I).ToString
         Next
 

@@ -253,32 +253,20 @@ Public Class Services
     Public Sub OutputData()
         Dim varname As String
         Dim status As Short
-        Dim time As String
         Dim data As Single() = New Single(100) {}
         Dim ftime As Single() = New Single(100) {}
-        Dim i As Long
 
         varname = "ResolvedTotal"
         status = VensimDLLWrapper.vensim_get_data(RunName, varname, "time", data, ftime, 100)
 
-        For i = 0 To status
-            time = "Time = " & ftime(i) & ", Value = " & data(i)
-        Next
         ResolvedTotal = data(99).ToString
         varname = "AvgWaiting"
         status = VensimDLLWrapper.vensim_get_data(RunName, varname, "time", data, ftime, 100)
 
-        For i = 0 To status
-            time = "Time = " & ftime(i) & ", Value = " & data(i)
-        Next
         AvgWaiting = data(99).ToString
         varname = "InQueue"
         status = VensimDLLWrapper.vensim_get_data(RunName, varname, "time", data, ftime, 100)
 
-        For i = 0 To status
-            time = "Time = " & ftime(i) & ", Value = " & data(i)
-
-        Next
         InQueue = data(99).ToString
         ShowQueue()
 
