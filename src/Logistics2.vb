@@ -719,8 +719,7 @@ Public Class Logistics2
     ''' Double buffering keeps the many background-image swaps in each frame from flickering.
     ''' </summary>
     Private Sub PreVentFlicker()
-        Dim MyForm = Me
-        With MyForm
+        With Me
             .SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
             .SetStyle(ControlStyles.UserPaint, True)
             .SetStyle(ControlStyles.AllPaintingInWmPaint, True)

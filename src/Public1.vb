@@ -374,17 +374,17 @@ Public Class Public1
     Private Sub ShowOutput()
         ' Int rounds down, not toward zero; 32512.7 shows as "32,512" and -0.5 shows as "-1". The
         ' group separator follows the current culture.
-        nr_people.Text = CStr(String.Format("{0:#,##0}", Int(People(ActualTime))))
-        nr_money.Text = CStr(String.Format("{0:$#,##0}", Int(Money(ActualTime))))
-        nr_safety.Text = CStr(String.Format("{0:#,##0}", Int(Safety(ActualTime))))
-        nr_air.Text = CStr(String.Format("{0:#,##0}", Int(Air(ActualTime))))
-        nr_culture.Text = CStr(String.Format("{0:#,##0}%", Int(Culture(ActualTime))))
-        nr_sports.Text = CStr(String.Format("{0:#,##0}%", Int(Sports(ActualTime))))
-        nr_unemployment.Text = CStr(String.Format("{0:#,##0}%", Int(Unemployment(ActualTime))))
-        nr_kinder.Text = CStr(String.Format("{0:#,##0}", Int(Kinder(ActualTime))))
-        nr_housing.Text = CStr(String.Format("{0:#,##0}%", Int(Housing(ActualTime))))
-        nr_green.Text = CStr(String.Format("{0:#,##0}%", Int(Green(ActualTime))))
-        nr_parking.Text = CStr(String.Format("{0:#,##0}", Int(Parking(ActualTime))))
+        nr_people.Text = String.Format("{0:#,##0}", Int(People(ActualTime)))
+        nr_money.Text = String.Format("{0:$#,##0}", Int(Money(ActualTime)))
+        nr_safety.Text = String.Format("{0:#,##0}", Int(Safety(ActualTime)))
+        nr_air.Text = String.Format("{0:#,##0}", Int(Air(ActualTime)))
+        nr_culture.Text = String.Format("{0:#,##0}%", Int(Culture(ActualTime)))
+        nr_sports.Text = String.Format("{0:#,##0}%", Int(Sports(ActualTime)))
+        nr_unemployment.Text = String.Format("{0:#,##0}%", Int(Unemployment(ActualTime)))
+        nr_kinder.Text = String.Format("{0:#,##0}", Int(Kinder(ActualTime)))
+        nr_housing.Text = String.Format("{0:#,##0}%", Int(Housing(ActualTime)))
+        nr_green.Text = String.Format("{0:#,##0}%", Int(Green(ActualTime)))
+        nr_parking.Text = String.Format("{0:#,##0}", Int(Parking(ActualTime)))
 
         ' Colours are tested on the raw Single, not on the truncated text; a Safety of 90.4 shows
         ' "90" yet is green, while exactly 90 is red because every test is strict.

@@ -40,8 +40,8 @@ Public Class Services
         SDResolve = 0
         ' Period 10 and SDResolve 0 match the two trackbars' designer values.
         Period = 10
-        Lbl_minutes.Text = (Period).ToString
-        Lbl_SD.Text = (SDResolve).ToString
+        Lbl_minutes.Text = Period.ToString
+        Lbl_SD.Text = SDResolve.ToString
         ' The period slider is shown only while Chk_SwitchIncoming is checked, and the box starts
         ' unchecked.
         TB_Period.Visible = False
@@ -308,13 +308,13 @@ Public Class Services
     ''' </summary>
     Private Sub TB_Period_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_Period.Scroll
         Period = TB_Period.Value
-        Lbl_minutes.Text = (Period).ToString
+        Lbl_minutes.Text = Period.ToString
         Simulate()
     End Sub
 
     Private Sub TB_StandardDeviation_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_StandardDeviation.Scroll
         SDResolve = TB_StandardDeviation.Value
-        Lbl_SD.Text = (SDResolve).ToString
+        Lbl_SD.Text = SDResolve.ToString
         Simulate()
     End Sub
 
