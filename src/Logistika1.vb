@@ -21,10 +21,10 @@ Public Class Logistika1
 
     Public Sub Form_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Beep() 'pipnuti
-        Dim victor As MsgBoxResult 'okno dotazu
-        victor = MsgBox("Do you really want to close the simulator?", MsgBoxStyle.YesNo) 'dotaz
+        Dim answer As MsgBoxResult 'okno dotazu
+        answer = MsgBox("Do you really want to close the simulator?", MsgBoxStyle.YesNo) 'dotaz
         ' Cancel keeps the form open.
-        If (victor = MsgBoxResult.No) Then 'ne vokynko zavirat
+        If (answer = MsgBoxResult.No) Then 'ne vokynko zavirat
             e.Cancel = True
         Else 'ano zavirat program 
             ' Yes ends the whole application, not just this form.

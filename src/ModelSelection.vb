@@ -69,7 +69,7 @@ Public Class ModelSelection
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Me.Hide()
-        Services.Services1_Load1()
+        Services.Services_Load1()
         Services.Show()
     End Sub
 

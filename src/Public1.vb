@@ -127,7 +127,7 @@ Public Class Public1
 
     Private Sub Simulate()
 
-        Dim Start As Short
+        Dim status As Short
         Dim command As String
 
 
@@ -138,12 +138,12 @@ Public Class Public1
 
         Loadmodel()
 
-        Start = vensim_be_quiet(2)
+        status = vensim_be_quiet(2)
 
         'Loading custom graph definitions
         command = "SPECIAL>READCUSTOM|Graphs4.vgf"
-        Start = vensim_command(command)
-        If Start = 0 Then
+        status = vensim_command(command)
+        If status = 0 Then
             MsgBox("Failed to load custom graphs")
             Exit Sub
         End If
@@ -156,34 +156,34 @@ Public Class Public1
         End If
 
         command = "SIMULATE>RUNNAME|Base2.vdf"
-        Start = vensim_command(command)
-        If Start = 0 Then
+        status = vensim_command(command)
+        If status = 0 Then
             MsgBox("Failed to delete runname")
             Exit Sub
         End If
 
         command = "SIMULATE>SETVAL|PopulationPolicy = " & PopulationPolicy.ToString
-        Start = vensim_command(command)
+        status = vensim_command(command)
         command = "SIMULATE>SETVAL|ReconstructPolicy = " & ReconstructPolicy.ToString
-        Start = vensim_command(command)
+        status = vensim_command(command)
         command = "SIMULATE>SETVAL|LimitCarsPolicy = " & LimitCarsPolicy.ToString
-        Start = vensim_command(command)
+        status = vensim_command(command)
         command = "SIMULATE>SETVAL|PreventCrimePolicy = " & PreventCrimePolicy.ToString
-        Start = vensim_command(command)
+        status = vensim_command(command)
         command = "SIMULATE>SETVAL|BuildGreenPolicy = " & BuildGreenPolicy.ToString
-        Start = vensim_command(command)
+        status = vensim_command(command)
         command = "SIMULATE>SETVAL|BuildParkingPolicy = " & BuildParkingPolicy.ToString
-        Start = vensim_command(command)
+        status = vensim_command(command)
 
-        ' Start holds only the result of the last SETVAL, so this test reflects BuildParkingPolicy
-        ' alone.
-        If Start = 0 Then
+        ' The status holds only the result of the last SETVAL, so this test reflects
+        ' BuildParkingPolicy alone.
+        If status = 0 Then
             MsgBox("Failed to set parameters")
             Exit Sub
         End If
 
 
-        If Start = 0 Then
+        If status = 0 Then
             MsgBox("Failed to display graph")
             Exit Sub
         End If
@@ -201,9 +201,9 @@ Public Class Public1
         ' Set a parent window for question dialogs and the like
         Dim macProcessNumber As Integer = 987316
         Dim winProcessNumber As Integer = 897545
-        Dim Start As Long
-        Start = vensim_set_parent_window(0, macProcessNumber, winProcessNumber)
-        If Start = 0 Then
+        Dim parentStatus As Long
+        parentStatus = vensim_set_parent_window(0, macProcessNumber, winProcessNumber)
+        If parentStatus = 0 Then
             MessageBox.Show("Error setting up parent window! Aborting.")
             Exit Sub
         End If
@@ -211,15 +211,15 @@ Public Class Public1
         ' Load Model
         Dim modelFile As String
         Dim command As String
-        Dim Start2 As Short
+        Dim status As Short
         modelFile = Intro.Model4path
         command = "SPECIAL>LOADMODEL|" & modelFile
-        Start2 = vensim_command(command)
+        status = vensim_command(command)
         command = "SPECIAL>CLEARRUNS|"
         vensim_command(command)
         ' This Exit Sub leaves only Loadmodel; Simulate still goes on to send its commands.
         ' CLEARRUNS is sent whether or not the load succeeded.
-        If Start2 = 0 Then
+        If status = 0 Then
             MessageBox.Show("Error loading model! Aborting.")
             Exit Sub
         End If

@@ -21,7 +21,7 @@ Public Class Services
     ''' Called directly rather than through the Load event. It sets the language, resets inputs to
     ''' the designer defaults and runs one simulation so the screen opens filled.
     ''' </summary>
-    Public Sub Services1_Load1()
+    Public Sub Services_Load1()
 
 
         PreVentFlicker()
@@ -192,7 +192,7 @@ Public Class Services
     ''' </summary>
     Private Sub LoadModel()
         Dim parent As IntPtr
-        Dim showFlags As Long
+        Dim parentStatus As Long
         Dim returnValue As Long
         Dim parent_x As Int32
         Dim parent_y As Int32
@@ -202,9 +202,9 @@ Public Class Services
         parent_x = 987316
         parent_y = 897545
 
-        showFlags = VensimDLLWrapper.vensim_set_parent_window(0, parent_x, parent_y)
+        parentStatus = VensimDLLWrapper.vensim_set_parent_window(0, parent_x, parent_y)
 
-        If showFlags = 0 Then
+        If parentStatus = 0 Then
             MessageBox.Show("Error setting up parent window! Aborting.")
         Else
             Dim filepath As String
@@ -219,14 +219,14 @@ Public Class Services
                 Dim filter As String
                 Dim buf As String
                 filter = "*"
-                Dim Queue As VensimDLLWrapper.VensimVarNames
-                Queue = VensimDLLWrapper.VensimVarNames.VARTYPE_ALL
+                Dim VarType As VensimDLLWrapper.VensimVarNames
+                VarType = VensimDLLWrapper.VensimVarNames.VARTYPE_ALL
 
                 ' First call sizes the buffer. The second fills it with the variable names, with
                 ' 10 spare characters.
-                returnValue = VensimDLLWrapper.vensim_get_varnames(filter, Queue, 0, 0)
+                returnValue = VensimDLLWrapper.vensim_get_varnames(filter, VarType, 0, 0)
                 buf = New String(" "c, returnValue + 10)
-                status = VensimDLLWrapper.vensim_get_varnames(filter, Queue, buf, returnValue)
+                status = VensimDLLWrapper.vensim_get_varnames(filter, VarType, buf, returnValue)
 
                 Dim at_end As Boolean = False
                 Dim pos As Long = 0
@@ -328,7 +328,7 @@ Public Class Services
         ModelSelection.Show()
     End Sub
 
-    Private Sub Logistics1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Services_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
