@@ -258,15 +258,14 @@ Public Class Services
 
         varname = "ResolvedTotal"
         status = VensimDLLWrapper.vensim_get_data(RunName, varname, "time", data, ftime, 100)
-
         ResolvedTotal = data(99).ToString
+
         varname = "AvgWaiting"
         status = VensimDLLWrapper.vensim_get_data(RunName, varname, "time", data, ftime, 100)
-
         AvgWaiting = data(99).ToString
+
         varname = "InQueue"
         status = VensimDLLWrapper.vensim_get_data(RunName, varname, "time", data, ftime, 100)
-
         InQueue = data(99).ToString
         ShowQueue()
 
